@@ -71,6 +71,9 @@ Public Class Form1
             paiall = 0
         Next t
         Paitotal.Text = Format(pai, "#.######")
+        mypaint.Dispose()
+        myBrush1.Dispose()
+        myBrush2.Dispose()
     End Sub
 
     Private Sub StopButton_Click( _
